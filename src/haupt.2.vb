@@ -23,7 +23,7 @@ Partial Public Class haupt
 
     Dim newpoint As New Point
     Dim formpoint As New Point
-    Dim Sendepuffer(500) As Byte
+    Public Sendepuffer(500) As Byte
 
     ''' <summary>
     ''' The order must match wertArt 0, 1, 2 and the Select Case in lampeEineAktualisieren.

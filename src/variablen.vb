@@ -4,7 +4,7 @@ Module variablen
 
     Structure hauswerte
         Public name As String
-        Public lampen As String
+        Public lampen As Integer
         Public zeitfaktor As Integer
         Public helligkeit As Integer
     End Structure
