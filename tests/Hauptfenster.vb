@@ -18,6 +18,8 @@ Public MustInherit Class Hauptfenster
     <TearDown>
     Public Sub Schließen()
         Global.Lichterpracht.My.MyProject.Forms.haupt = Nothing
+        Global.Lichterpracht.My.MyProject.Forms.FormEinstellungen = Nothing
+        Global.Lichterpracht.My.MyProject.Forms.FormÜber = Nothing
     End Sub
 
     Protected Sub Verbinden()

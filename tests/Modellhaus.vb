@@ -5,13 +5,13 @@
 <SetUpFixture>
 Public Class Modellhaus
     Private Shared ReadOnly Protokoll As String = Path.Combine(Path.GetTempPath(), "modellhaus-test.log")
-    Private Shared prozess As Process
+    Private Shared prozessId As Integer
 
     <OneTimeSetUp>
     Public Sub Starten()
         Dim skript = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../stubs/modellhaus.sh"))
         File.WriteAllText(Protokoll, "")
-        prozess = Process.Start("setsid", "bash -c ""exec '" & skript & "' /dev/ttyUSB0 2>>'" & Protokoll & "'""")
+        prozessId = Shell("setsid bash -c ""exec '" & skript & "' /dev/ttyUSB0 2>>'" & Protokoll & "'""")
         For i = 1 To 50
             If File.Exists("/dev/ttyUSB0") Then Return
             Threading.Thread.Sleep(100)
@@ -21,7 +21,7 @@ Public Class Modellhaus
 
     <OneTimeTearDown>
     Public Sub Beenden()
-        Process.Start("kill", "-- -" & prozess.Id).WaitForExit()
+        Shell("kill -- -" & prozessId, AppWinStyle.Hide, True)
     End Sub
 
     ''' <summary>Where the next bytes will stand, for Empfangen.</summary>
