@@ -304,11 +304,13 @@ Partial Public Class haupt
 
     ''' <summary>
     ''' The mode is stored before the trackbar visibility changes, so the label refresh triggered by
-    ''' VisibleChanged sees the new mode.
+    ''' VisibleChanged sees the new mode. A label that stays visible gets no VisibleChanged, so An MIN,
+    ''' the one label that depends on the mode, is refreshed here as well.
     ''' </summary>
     Private Sub ComboBoxArt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxArt.SelectedIndexChanged
         a(haus, lampe).wertArt = ComboBoxArt.SelectedIndex
         lampeEineAktualisieren(lampe, 1)
+        anmineinstellen()
         Select Case a(haus, lampe).wertArt
             Case 0
                 TbAusMin.Visible = True

@@ -10,6 +10,7 @@ Public MustInherit Class Hauptfenster
         Global.Lichterpracht.My.MyProject.Forms.haupt = Nothing
         ReDim h(häuser)
         ReDim a(häuser, lampen)
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         f = Global.Lichterpracht.My.MyProject.Forms.haupt
         f.Show()
         Application.DoEvents()
@@ -47,5 +48,11 @@ Public MustInherit Class Hauptfenster
     ''' <summary>Raises a control's event as the control itself does, e.g. "OnMouseDown".</summary>
     Protected Shared Sub Auslösen(steuerelement As Control, methode As String, e As EventArgs)
         steuerelement.GetType().GetMethod(methode, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(steuerelement, {e})
+    End Sub
+
+    ''' <summary>Moves a slider as the user does, which raises Scroll.</summary>
+    Protected Shared Sub Schieben(regler As TrackBar, wert As Integer)
+        regler.Value = wert
+        Auslösen(regler, "OnScroll", EventArgs.Empty)
     End Sub
 End Class
