@@ -1,7 +1,8 @@
 ' Stand-in for System.IO.Ports.SerialPort, compiled in only where the OS is not Windows (see
 ' src/Lichterpracht.vbproj): Mono's own port cannot be created with DiscardNull set nor open a
 ' pseudo terminal. It holds only the members the program calls. The port is the device file that
-' PortName names, read and written through the C library.
+' PortName names, read and written through the C library. DataReceived is posted to the thread
+' that opened the port, as Mono's Windows Forms hangs when a control is changed from another thread.
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports System.Text
@@ -44,6 +45,7 @@ Namespace Global.System.IO.Ports
 
         Private fd As Integer = -1
         Private leser As Thread
+        Private kontext As SynchronizationContext
         Private ReadOnly empfangen As New List(Of Byte)
 
         Public Property BaudRate As Integer = 9600
@@ -70,6 +72,7 @@ Namespace Global.System.IO.Ports
             If fd >= 0 Then Throw New InvalidOperationException("The port is already open.")
             fd = c_open(PortName, O_RDWR Or O_NOCTTY)
             If fd < 0 Then Throw New IO.IOException("The port '" & PortName & "' cannot be opened (errno " & Marshal.GetLastWin32Error() & ").")
+            kontext = If(SynchronizationContext.Current, New SynchronizationContext())
             leser = New Thread(AddressOf lesen) With {.IsBackground = True}
             leser.Start(fd)
         End Sub
@@ -122,7 +125,7 @@ Namespace Global.System.IO.Ports
                         If Not (DiscardNull AndAlso puffer(i) = 0) Then empfangen.Add(puffer(i))
                     Next
                 End SyncLock
-                RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs())
+                kontext.Post(Sub() RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs()), Nothing)
             Loop
         End Sub
     End Class

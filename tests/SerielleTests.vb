@@ -27,8 +27,12 @@ Public Class SerielleTests
         Assert.That(f.rtbSerialin.Visible AndAlso f.tbSerialout.Visible, [Is].True)
         Verbinden()
         f.tbSerialout.Text = "hallo"
-        Assert.That(Gesendet(Sub() Auslösen(f.tbSerialout, "OnKeyDown", New KeyEventArgs(Keys.Enter)), "104 97 108 108 111 "),
-                    [Is].EqualTo("104 97 108 108 111 "))
+        Dim ab = Modellhaus.Marke()
+        Auslösen(f.tbSerialout, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        ' The answer reaches the in box only through the window's message loop, not the reader thread.
+        Threading.Thread.Sleep(1000)
+        Assert.That(f.rtbSerialin.Text, Does.Not.Contain("104 97 108 108 111"))
+        Assert.That(Modellhaus.Empfangen(ab, "104 97 108 108 111 "), [Is].EqualTo("104 97 108 108 111 "))
         Assert.That(f.tbSerialout.Text, [Is].Empty)
         For i = 1 To 30
             If f.rtbSerialin.Text.Contains("104 97 108 108 111") Then Exit For
