@@ -88,7 +88,7 @@ Partial Public Class haupt
                 a(haus, lampe).wertB = 62 - lampe * 2 - haus * 2
                 a(haus, lampe).wertAnMin = 25 - haus * 2
                 a(haus, lampe).wertAnMax = 100 - haus * 2
-                a(haus, lampe).wertAnMax = 50 - haus * 2
+                a(haus, lampe).wertAusMin = 50 - haus * 2
                 a(haus, lampe).wertAusMax = 100 - haus * 2
                 a(haus, lampe).posX = x
                 a(haus, lampe).posY = y

@@ -11,7 +11,7 @@ Public Class RegelTests
         Assert.That({a(1, 1).wertAusMin, f.TbAusMin.Value}, [Is].EqualTo({50, 50}))
         f.TbAnMin.Value = 100
         Assert.That(a(1, 1).wertAnMax, [Is].EqualTo(100))
-        Assert.That({a(1, 2).wertAusMin, a(1, 2).wertAusMax, a(1, 2).wertAnMax}, [Is].EqualTo({0, 98, 48}))
+        Assert.That({a(1, 2).wertAusMin, a(1, 2).wertAusMax, a(1, 2).wertAnMax}, [Is].EqualTo({48, 98, 98}))
 
         ' Treppenlicht copies to every stair-light lamp of the house, and to no other lamp.
         f.Lampenwähler.Value = 2
@@ -24,7 +24,7 @@ Public Class RegelTests
         Assert.That({a(1, 2).wertAusMin, a(1, 2).wertAusMax, a(1, 3).wertAusMin}, [Is].EqualTo({100, 100, 100}))
         f.TbAnMin.Value = 70
         Assert.That({a(1, 2).wertAnMin, a(1, 3).wertAnMin}, [Is].EqualTo({70, 70}))
-        Assert.That({a(1, 4).wertAusMin, a(1, 4).wertAusMax, a(1, 4).wertAnMin}, [Is].EqualTo({0, 98, 23}))
+        Assert.That({a(1, 4).wertAusMin, a(1, 4).wertAusMax, a(1, 4).wertAnMin}, [Is].EqualTo({48, 98, 23}))
 
         ' An MAX clamps An MIN of the current lamp, whatever its mode.
         f.Lampenwähler.Value = 1
@@ -37,10 +37,10 @@ Public Class RegelTests
         Assert.That(f.lUpAusMax.Text, [Is].EqualTo("98 sec Aus MAX"))
         Schieben(f.TbZeit, 5)
         Assert.That(f.zeitist.Text, [Is].EqualTo("x 2"))
-        Assert.That(f.lUpAusMin.Text, [Is].EqualTo("0 sec Aus MIN"))
+        Assert.That(f.lUpAusMin.Text, [Is].EqualTo("96 sec Aus MIN"))
         Assert.That(f.lUpAusMax.Text, [Is].EqualTo("3.3 min Aus MAX"))
         Assert.That(f.lUpAnMin.Text, [Is].EqualTo("46 sec An MIN"))
-        Assert.That(f.lUpAnMax.Text, [Is].EqualTo("96 sec An MAX"))
+        Assert.That(f.lUpAnMax.Text, [Is].EqualTo("3.3 min An MAX"))
         f.TbAusMax.Value = 50
         Assert.That(f.lUpAusMax.Text, [Is].EqualTo("1.7 min Aus MAX"))
         f.ComboBoxArt.SelectedIndex = 1

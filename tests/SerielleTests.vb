@@ -119,14 +119,14 @@ Public Class SerielleTests
         f.LampenanzahlUpDown.Value = 2
         Verbinden()
         Assert.That(Gesendet(AddressOf f.BuÜbertragen.PerformClick, " 99 "),
-                    [Is].EqualTo("250 1 50 3 80 250 1 100 1 86 86 58 0 98 23 48 0 2 99 "))
+                    [Is].EqualTo("250 1 50 3 80 250 1 100 1 86 86 58 48 98 23 98 0 2 99 "))
         f.RaFunktionslicht.Checked = True
         Assert.That(Gesendet(AddressOf f.BuÜbertragen.PerformClick, " 99 "),
-                    [Is].EqualTo("250 1 50 3 80 250 1 100 1 86 86 58 0 98 23 48 0 0 99 "))
+                    [Is].EqualTo("250 1 50 3 80 250 1 100 1 86 86 58 48 98 23 98 0 0 99 "))
         f.RaNurHaus.Checked = True
         f.RaDauerlicht.Checked = True
-        Assert.That(Gesendet(AddressOf f.BuÜbertragen.PerformClick, " 48 0 2 2 84 84 56 0 98 23 48 0 2 "),
-                    [Is].EqualTo("250 1 50 3 80 250 1 130 2 1 86 86 58 0 98 23 48 0 2 2 84 84 56 0 98 23 48 0 2 "))
+        Assert.That(Gesendet(AddressOf f.BuÜbertragen.PerformClick, " 98 0 2 2 84 84 56 48 98 23 98 0 2 "),
+                    [Is].EqualTo("250 1 50 3 80 250 1 130 2 1 86 86 58 48 98 23 98 0 2 2 84 84 56 48 98 23 98 0 2 "))
         Assert.That(f.GbÜbertragen.Enabled, [Is].True)
     End Sub
 

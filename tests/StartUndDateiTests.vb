@@ -8,6 +8,7 @@ Public Class StartUndDateiTests
         Assert.That(f.LampenanzahlUpDown.Value, [Is].EqualTo(20))
         Assert.That(f.LaName.Text, [Is].EqualTo("Zimmer 1"))
         Assert.That({f.UpR.Value, f.UpG.Value, f.UpB.Value}, [Is].EqualTo({86, 86, 58}))
+        Assert.That({f.TbAusMin.Value, f.TbAusMax.Value, f.TbAnMin.Value, f.TbAnMax.Value}, [Is].EqualTo({48, 98, 23, 98}))
         Assert.That(f.hellist.Text, [Is].EqualTo("80%"))
         For i = 1 To 20
             Dim box = f.Controls.Find("GbLa" & i, True)(0)
