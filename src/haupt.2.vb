@@ -195,7 +195,9 @@ Partial Public Class haupt
     End Sub
 
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
-        rtbSerialin.Text += SerialPort1.ReadExisting()
+        ' The port raises this on its own thread, so the text is handed to the window's thread.
+        Dim text As String = SerialPort1.ReadExisting()
+        BeginInvoke(New MethodInvoker(Sub() rtbSerialin.Text += text))
     End Sub
 
 

@@ -25,7 +25,12 @@ Public Class SerielleTests
     Public Sub Monitor_zeigt_sich_sendet_und_empfängt()
         f.TbProjektname.Text = "testan"
         Assert.That(f.rtbSerialin.Visible AndAlso f.tbSerialout.Visible, [Is].True)
+        ' Opened where no window's context is current, the port raises DataReceived on another
+        ' thread, as the framework's port does.
+        Dim fenster = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         Verbinden()
+        Threading.SynchronizationContext.SetSynchronizationContext(fenster)
         f.tbSerialout.Text = "hallo"
         Dim ab = Modellhaus.Marke()
         Auslösen(f.tbSerialout, "OnKeyDown", New KeyEventArgs(Keys.Enter))
