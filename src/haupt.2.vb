@@ -246,16 +246,13 @@ Partial Public Class haupt
     Private Sub LoadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadToolStripMenuItem.Click
         OpenFileDialog1.Title = "Laden von Lichterpracht Dateien"
         OpenFileDialog1.Filter = "Lichterpracht Dateien (*.lipra)|*.lipra"
-        OpenFileDialog1.ShowDialog()
-
-        If OpenFileDialog1.FileName > "" Then lipraRead()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName > "" Then lipraRead() Else MsgBox("Keine Datei geladen")
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         SaveFileDialog1.Title = "Speichern der Lichterpracht Daten"
         SaveFileDialog1.Filter = "Lichterpracht Datei (*.lipra)|*.lipra"
-        SaveFileDialog1.ShowDialog()
-        If SaveFileDialog1.FileName > "" Then
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName > "" Then
             Label4.Text = SaveFileDialog1.FileName
             lipraSave()
         End If

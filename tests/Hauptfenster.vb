@@ -28,13 +28,13 @@ Public MustInherit Class Hauptfenster
         Assert.That(f.BuVerbinden.Text, [Is].EqualTo("trennen"))
     End Sub
 
-    ''' <summary>Runs aktion and closes the message box it shows; returns whether one was shown.</summary>
+    ''' <summary>Runs aktion and cancels the message box or file dialog it shows; returns whether one was shown.</summary>
     Protected Shared Function MitMeldung(aktion As Action) As Boolean
         Dim gezeigt = False
         Using uhr As New Timer With {.Interval = 100}
             AddHandler uhr.Tick,
                 Sub()
-                    For Each fenster In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                    For Each fenster In Application.OpenForms.Cast(Of Form).Where(Function(x) {"MessageBoxForm", "DialogForm"}.Contains(x.GetType().Name)).ToList()
                         gezeigt = True
                         fenster.Close()
                     Next

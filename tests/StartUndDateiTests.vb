@@ -53,7 +53,7 @@ Public Class StartUndDateiTests
     End Sub
 
     <Test>
-    Public Sub Laden_einer_kurzen_Datei_meldet_und_ändert_nichts()
+    Public Sub Laden_einer_kurzen_Datei_oder_abgebrochen_meldet_und_ändert_nichts()
         Dim datei = Path.Combine(Path.GetTempPath(), "kurz.lipra")
         File.WriteAllLines(datei, {"Dorf", "Haus A", "20"})
         f.OpenFileDialog1.FileName = datei
@@ -61,6 +61,13 @@ Public Class StartUndDateiTests
         Assert.That(f.Hausname.Text, [Is].EqualTo("Haus 1"))
         Assert.That(f.TbProjektname.Text, [Is].EqualTo(""))
         Assert.That(f.Label4.Text, [Is].EqualTo("Keine Datei geladen"))
+
+        ' A cancelled dialog reads no file, not even the one loaded before.
+        f.SaveFileDialog1.FileName = datei
+        f.lipraSave()
+        f.Hausname.Text = "Scheune"
+        Assert.That(MitMeldung(AddressOf f.LoadToolStripMenuItem.PerformClick), [Is].True)
+        Assert.That(f.Hausname.Text, [Is].EqualTo("Scheune"))
     End Sub
 
     <Test>
