@@ -175,6 +175,7 @@ Partial Public Class haupt
             GbRadioRot.Enabled = True
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
