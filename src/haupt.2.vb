@@ -629,6 +629,11 @@ Partial Public Class haupt
                     Select Case a(haus, l).wertArt
                         Case 1
                             a(haus, l).wertAnMin = TbAnMin.Value
+                            If a(haus, l).wertAnMax < a(haus, l).wertAnMin Then
+                                a(haus, l).wertAnMax = a(haus, l).wertAnMin
+                                anmaxeinstellen()
+                                TbAnMax.Value = a(haus, lampe).wertAnMax
+                            End If
                         Case Else
                     End Select
                 Next
