@@ -34,7 +34,7 @@ Partial Public Class haupt
         InitializeComponent()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub haupt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '打开串口前必须加入的一条语句，用于解决C#多线程时访问控件时的一个错误
         CheckForIllegalCrossThreadCalls = False
@@ -181,7 +181,7 @@ Partial Public Class haupt
     End Sub
 
 
-    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles tbSerialout.KeyDown
+    Private Sub tbSerialout_KeyDown(sender As Object, e As KeyEventArgs) Handles tbSerialout.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             Try
@@ -202,7 +202,7 @@ Partial Public Class haupt
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles BuSerialLesen.Click
+    Private Sub BuSerialLesen_Click(sender As Object, e As EventArgs) Handles BuSerialLesen.Click
 
         Try
 
@@ -439,14 +439,14 @@ Partial Public Class haupt
         If Gbs.Length > 0 Then
             Gbs(0).BackColor = Color.FromArgb(a(haus, i).wertR * 2.5, a(haus, i).wertG * 2.5, a(haus, i).wertB * 2.5)
             ' ForeColor matches BackColor, so the lamp number in Text is hidden but can still be
-            ' read by LaBu_Click.
+            ' read by LaBu_MouseDown.
             Gbs(0).ForeColor = Gbs(0).BackColor       'for button cantrolling colors
         End If
 
 
     End Sub
 
-    Private Sub LaBu_Click(sender As Object, e As MouseEventArgs) Handles LaBu2.MouseDown, LaBu1.MouseDown, LaBu20.MouseDown, LaBu19.MouseDown, LaBu18.MouseDown, LaBu17.MouseDown, LaBu16.MouseDown, LaBu15.MouseDown, LaBu14.MouseDown, LaBu13.MouseDown, LaBu12.MouseDown, LaBu11.MouseDown, LaBu10.MouseDown, LaBu9.MouseDown, LaBu8.MouseDown, LaBu7.MouseDown, LaBu6.MouseDown, LaBu5.MouseDown, LaBu4.MouseDown, LaBu3.MouseDown
+    Private Sub LaBu_MouseDown(sender As Object, e As MouseEventArgs) Handles LaBu2.MouseDown, LaBu1.MouseDown, LaBu20.MouseDown, LaBu19.MouseDown, LaBu18.MouseDown, LaBu17.MouseDown, LaBu16.MouseDown, LaBu15.MouseDown, LaBu14.MouseDown, LaBu13.MouseDown, LaBu12.MouseDown, LaBu11.MouseDown, LaBu10.MouseDown, LaBu9.MouseDown, LaBu8.MouseDown, LaBu7.MouseDown, LaBu6.MouseDown, LaBu5.MouseDown, LaBu4.MouseDown, LaBu3.MouseDown
 
         Dim Gbs() As Control = Controls.Find("GbLa" & Lampenwähler.Value, True)
         If Gbs.Length > 0 Then
@@ -660,50 +660,50 @@ Partial Public Class haupt
         lampeEineAktualisieren(lampe, 1)
     End Sub
 
-    Private Sub NumericUpDownR_ValueChanged(sender As Object, e As EventArgs) Handles UpR.ValueChanged
+    Private Sub UpR_ValueChanged(sender As Object, e As EventArgs) Handles UpR.ValueChanged
 
         TrackBarR.Value = sender.Value
         rotSenden()
 
     End Sub
 
-    Private Sub NumericUpDownG_ValueChanged(sender As Object, e As EventArgs) Handles UpG.ValueChanged
+    Private Sub UpG_ValueChanged(sender As Object, e As EventArgs) Handles UpG.ValueChanged
 
         TrackBarG.Value = sender.Value
         grünSenden()
 
     End Sub
 
-    Private Sub NumericUpDownB_ValueChanged(sender As Object, e As EventArgs) Handles UpB.ValueChanged
+    Private Sub UpB_ValueChanged(sender As Object, e As EventArgs) Handles UpB.ValueChanged
 
         TrackBarB.Value = sender.Value
         blauSenden()
 
     End Sub
 
-    Private Sub NumericUpDownR_KeyDown(sender As Object, e As KeyEventArgs) Handles UpR.KeyDown
+    Private Sub UpR_KeyDown(sender As Object, e As KeyEventArgs) Handles UpR.KeyDown
         If e.KeyCode = Keys.Enter Then
             UpG.Focus()
         End If
     End Sub
 
-    Private Sub NumericUpDownG_KeyDown(sender As Object, e As KeyEventArgs) Handles UpG.KeyDown
+    Private Sub UpG_KeyDown(sender As Object, e As KeyEventArgs) Handles UpG.KeyDown
         If e.KeyCode = Keys.Enter Then
             UpB.Focus()
         End If
     End Sub
 
-    Private Sub NumericUpDownR_Enter(sender As Object, e As EventArgs) Handles UpR.Enter
+    Private Sub UpR_Enter(sender As Object, e As EventArgs) Handles UpR.Enter
         UpR.Select(0, Len(UpR.Text))
     End Sub
 
-    Private Sub NumericUpDownG_Enter(sender As Object, e As EventArgs) Handles UpG.Enter
+    Private Sub UpG_Enter(sender As Object, e As EventArgs) Handles UpG.Enter
         grünSenden()
 
         UpG.Select(0, Len(UpG.Text))
     End Sub
 
-    Private Sub NumericUpDownB_Enter(sender As Object, e As EventArgs) Handles UpB.Enter
+    Private Sub UpB_Enter(sender As Object, e As EventArgs) Handles UpB.Enter
         blauSenden()
         UpB.Select(0, Len(UpB.Text))
     End Sub
@@ -719,7 +719,7 @@ Partial Public Class haupt
 
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAn.CheckedChanged
+    Private Sub RadioRotAn_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAn.CheckedChanged
 
         ' CheckedChanged also fires when the button is cleared, e.g. by CloseMySerial, so a frame
         ' is sent only on checking.

@@ -3,7 +3,7 @@ Partial Public Class haupt
 
     'Erforderlich für die Steuerelementvorlage.
 
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAus.CheckedChanged
+    Private Sub RadioRotAus_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAus.CheckedChanged
         If RadioRotAus.Checked = True Then
             ' Inside this handler h is a local byte array, so the house array h(haus) cannot be
             ' reached here. Only the first four bytes are sent.
@@ -77,7 +77,7 @@ Partial Public Class haupt
 
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles rtbSerialin.TextChanged
+    Private Sub rtbSerialin_TextChanged(sender As Object, e As EventArgs) Handles rtbSerialin.TextChanged
         ' Moves the caret to the end, so incoming text keeps scrolling into view.
         rtbSerialin.SelectionLength = 0
         rtbSerialin.SelectionStart = rtbSerialin.Text.Length
