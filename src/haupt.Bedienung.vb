@@ -65,8 +65,6 @@ Partial Public Class haupt
 
         LampenanzahlUpDown.Maximum = 20
 
-        ' These locals hide the fields x and y, so building the default layout does not touch the
-        ' drag offset.
         Dim x As Integer = 200
         Dim y As Integer = 600
 
@@ -477,8 +475,8 @@ Partial Public Class haupt
             If Gbs.Length > 0 Then
                 ' The offset is snapped to 10 pixels by integer division, e.g. 537 - 210 = 327,
                 ' and 327 \ 10 * 10 = 320.
-                x = Math.Round((MousePosition.X - Gbs(0).Location.X) \ 10, 0) * 10
-                y = Math.Round((MousePosition.Y - Gbs(0).Location.Y) \ 10, 0) * 10
+                versatzX = Math.Round((MousePosition.X - Gbs(0).Location.X) \ 10, 0) * 10
+                versatzY = Math.Round((MousePosition.Y - Gbs(0).Location.Y) \ 10, 0) * 10
             End If
 
         End If
@@ -497,8 +495,8 @@ Partial Public Class haupt
                 newpoint = Control.MousePosition
                 ' Snaps the mouse to the 10-pixel grid and subtracts the grab offset, e.g. 853 \
                 ' 10 * 10 - 320 = 530.
-                newpoint.X = Math.Round(newpoint.X \ 10, 0) * 10 - x
-                newpoint.Y = Math.Round(newpoint.Y \ 10, 0) * 10 - y
+                newpoint.X = Math.Round(newpoint.X \ 10, 0) * 10 - versatzX
+                newpoint.Y = Math.Round(newpoint.Y \ 10, 0) * 10 - versatzY
 
                 ' nummer is a string and is converted to the array index here.
                 a(haus, nummer).posX = newpoint.X

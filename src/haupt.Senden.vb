@@ -5,16 +5,15 @@ Partial Public Class haupt
 
     Private Sub RadioRotAus_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAus.CheckedChanged
         If RadioRotAus.Checked = True Then
-            ' Inside this handler h is a local byte array, so the house array h(haus) cannot be
-            ' reached here. Only the first four bytes are sent.
-            Dim h(4) As Byte
-            h(0) = 250
-            h(1) = CByte(Hauswähler.Value)
-            h(2) = 200
-            h(3) = 0
+            ' Only the first four bytes are sent.
+            Dim bytes(4) As Byte
+            bytes(0) = 250
+            bytes(1) = CByte(Hauswähler.Value)
+            bytes(2) = 200
+            bytes(3) = 0
 
             Try
-                SerialPort1.Write(h, 0, 4)
+                SerialPort1.Write(bytes, 0, 4)
             Catch ex As Exception
                 MsgBox(ex.Message)
                 CloseMySerial()

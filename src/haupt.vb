@@ -4,8 +4,8 @@ Imports System.IO.Ports
 Partial Public Class haupt
     Inherits System.Windows.Forms.Form
 
-    Dim x As Integer
-    Dim y As Integer
+    Dim versatzX As Integer
+    Dim versatzY As Integer
 
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
