@@ -264,8 +264,6 @@ Partial Public Class haupt
         ''''''''''''''''''''''''''''''''''''''''''''''''
 
 
-        Static vorher As Integer = 1
-
         ' lampe still holds the previous selection here, so its box is greyed before lampe takes
         ' the new value below.
         Dim Gbs() As Control = Controls.Find("GbLa" & lampe, True)
@@ -278,8 +276,6 @@ Partial Public Class haupt
         ''''''''''''''''''''''''''''''''''''''''''''''''
 
         lampe = Lampenwähler.Value
-
-        vorher = lampe
 
         Gbs = Controls.Find("GbLa" & lampe, True)
 
@@ -466,17 +462,16 @@ Partial Public Class haupt
 
         If e.Button = MouseButtons.Left Then
 
-            Dim nummer As String = ""
-            nummer = sender.name
+            Dim nummer As String = sender.name
             ' Strips the four-character "LaLa" prefix, e.g. "LaLa12" gives "12".
             nummer = Mid(nummer, 5, Len(nummer) - 4)
 
             Dim Gbs() As Control = Controls.Find("GbLa" & nummer, True)
             If Gbs.Length > 0 Then
                 ' The offset is snapped to 10 pixels by integer division, e.g. 537 - 210 = 327,
-                ' and 327 \ 10 * 10 = 320.
-                versatzX = Math.Round((MousePosition.X - Gbs(0).Location.X) \ 10, 0) * 10
-                versatzY = Math.Round((MousePosition.Y - Gbs(0).Location.Y) \ 10, 0) * 10
+                ' and (327 \ 10) * 10 = 320.
+                versatzX = ((MousePosition.X - Gbs(0).Location.X) \ 10) * 10
+                versatzY = ((MousePosition.Y - Gbs(0).Location.Y) \ 10) * 10
             End If
 
         End If
@@ -486,17 +481,16 @@ Partial Public Class haupt
     Private Sub LaLa_MouseMove(sender As Object, e As MouseEventArgs) Handles LaLa1.MouseMove, LaLa2.MouseMove, LaLa20.MouseMove, LaLa19.MouseMove, LaLa18.MouseMove, LaLa17.MouseMove, LaLa16.MouseMove, LaLa15.MouseMove, LaLa14.MouseMove, LaLa13.MouseMove, LaLa12.MouseMove, LaLa11.MouseMove, LaLa10.MouseMove, LaLa9.MouseMove, LaLa8.MouseMove, LaLa7.MouseMove, LaLa6.MouseMove, LaLa5.MouseMove, LaLa4.MouseMove, LaLa3.MouseMove
 
         If e.Button = MouseButtons.Left Then
-            Dim nummer As String = ""
-            nummer = sender.name
+            Dim nummer As String = sender.name
             nummer = Mid(nummer, 5, Len(nummer) - 4)
 
             Dim Gbs() As Control = Controls.Find("GbLa" & nummer, True)
             If Gbs.Length > 0 Then
                 newpoint = Control.MousePosition
-                ' Snaps the mouse to the 10-pixel grid and subtracts the grab offset, e.g. 853 \
-                ' 10 * 10 - 320 = 530.
-                newpoint.X = Math.Round(newpoint.X \ 10, 0) * 10 - versatzX
-                newpoint.Y = Math.Round(newpoint.Y \ 10, 0) * 10 - versatzY
+                ' Snaps the mouse to the 10-pixel grid and subtracts the grab offset, e.g. (853 \
+                ' 10) * 10 - 320 = 530.
+                newpoint.X = (newpoint.X \ 10) * 10 - versatzX
+                newpoint.Y = (newpoint.Y \ 10) * 10 - versatzY
 
                 ' nummer is a string and is converted to the array index here.
                 a(haus, nummer).posX = newpoint.X
@@ -704,11 +698,6 @@ Partial Public Class haupt
     Private Sub UpB_Enter(sender As Object, e As EventArgs) Handles UpB.Enter
         blauSenden()
         UpB.Select(0, Len(UpB.Text))
-    End Sub
-
-    Private Sub NumericUpDownGr_Enter(sender As Object, e As EventArgs) Handles UpG.Enter
-        UpG.Select(0, Len(UpG.Text))
-
     End Sub
 
     Private Sub changeBackground()

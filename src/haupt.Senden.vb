@@ -8,7 +8,7 @@ Partial Public Class haupt
             ' Only the first four bytes are sent.
             Dim bytes(4) As Byte
             bytes(0) = 250
-            bytes(1) = CByte(Hauswähler.Value)
+            bytes(1) = Hauswähler.Value
             bytes(2) = 200
             bytes(3) = 0
 
@@ -33,7 +33,7 @@ Partial Public Class haupt
         hellZeitSenden()
         If RaNurLampe.Checked = True Then
             Sendepuffer(0) = 250
-            Sendepuffer(1) = CByte(Hauswähler.Value)
+            Sendepuffer(1) = Hauswähler.Value
             Sendepuffer(2) = 100
             ' Frame 250, house, 100, then the record at 3..12, so lenght is 13.
             lenght = lampendatenInSendepuffer(lampe, 3)
@@ -51,7 +51,7 @@ Partial Public Class haupt
         End If
         If RaNurHaus.Checked = True Then
             Sendepuffer(0) = 250
-            Sendepuffer(1) = CByte(Hauswähler.Value)
+            Sendepuffer(1) = Hauswähler.Value
             ' The header carries the lamp count. If the count is zero, only this header is sent.
             Sendepuffer(2) = 130
             Sendepuffer(3) = h(haus).lampen
@@ -85,7 +85,7 @@ Partial Public Class haupt
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Sendepuffer(0) = 250
-        Sendepuffer(1) = CByte(Hauswähler.Value)
+        Sendepuffer(1) = Hauswähler.Value
         Sendepuffer(2) = 30
         sendeSendepuffer(3)
     End Sub
@@ -120,27 +120,25 @@ Partial Public Class haupt
     ''' <summary>
     ''' Height and label position must match machSichtbar, which restores 94 and y = 158.
     ''' </summary>
-    Private Function machUnsichtbar()
+    Private Sub machUnsichtbar()
 
         rtbSerialin.Visible = False
-        tbSerialout.Visible = False
         tbSerialout.Visible = False
         labelBaud.Visible = False
         cbBaud.Visible = False
         GbPortwahl.Height = 60
         labelLampeninfo.Location = New Point(12, 90)
-    End Function
+    End Sub
 
-    Private Function machSichtbar()
+    Private Sub machSichtbar()
 
         rtbSerialin.Visible = True
-        tbSerialout.Visible = True
         tbSerialout.Visible = True
         labelBaud.Visible = True
         cbBaud.Visible = True
         GbPortwahl.Height = 94
         labelLampeninfo.Location = New Point(12, 158)
-    End Function
+    End Sub
 
     Private Sub tbzeiteinstellen()
         TbZeit.Value = h(haus).zeitfaktor
@@ -165,11 +163,10 @@ Partial Public Class haupt
     End Sub
 
     Private Sub ausmineinstellen()
-        Dim s As Decimal = 0
         ' Stored steps times the factor, in seconds. Below 100 they are shown as seconds,
         ' otherwise as minutes with one decimal. E.g. 50 * 3 = 150 s shows as 2.5 min (culture
         ' decimal separator).
-        s = a(haus, lampe).wertAusMin * zeitf
+        Dim s As Decimal = a(haus, lampe).wertAusMin * zeitf
         If s < 100 Then
             lUpAusMin.Text = Format(s, "0") + " sec Aus MIN"
         Else
@@ -178,8 +175,7 @@ Partial Public Class haupt
     End Sub
     Private Sub ausmaxeinstellen()
 
-        Dim s As Decimal = 0
-        s = CInt(a(haus, lampe).wertAusMax) * zeitf
+        Dim s As Decimal = a(haus, lampe).wertAusMax * zeitf
 
         If s < 100 Then
             lUpAusMax.Text = Format(s, "0") + " sec Aus MAX"
@@ -207,8 +203,7 @@ Partial Public Class haupt
     End Sub
     Private Sub anmaxeinstellen()
 
-        Dim s As Decimal = 0
-        s = CInt(a(haus, lampe).wertAnMax) * zeitf
+        Dim s As Decimal = a(haus, lampe).wertAnMax * zeitf
         If s < 100 Then
             lUpAnMax.Text = Format(s, "0") + " sec An MAX"
         Else
@@ -218,12 +213,12 @@ Partial Public Class haupt
 
     Private Sub tbhelleinstellen()
         TbHell.Value = h(haus).helligkeit
-        hellist.Text = CStr(TbHell.Value) & "%"
+        hellist.Text = TbHell.Value & "%"
 
     End Sub
 
     Private Sub TbHell_Scroll(sender As Object, e As EventArgs) Handles TbHell.Scroll
-        hellist.Text = CStr(TbHell.Value) & "%"
+        hellist.Text = TbHell.Value & "%"
         h(haus).helligkeit = TbHell.Value
 
         If BuVerbinden.Text <> "verbinden" Then
@@ -242,10 +237,10 @@ Partial Public Class haupt
     ''' </summary>
     Private Sub hellZeitSenden()
         Sendepuffer(0) = 250
-        Sendepuffer(1) = CByte(Hauswähler.Value)
+        Sendepuffer(1) = Hauswähler.Value
         Sendepuffer(2) = 50
-        Sendepuffer(3) = CByte(TbZeit.Value)
-        Sendepuffer(4) = CByte(TbHell.Value)
+        Sendepuffer(3) = TbZeit.Value
+        Sendepuffer(4) = TbHell.Value
         sendeSendepuffer(5)
     End Sub
     ''' <summary>
@@ -256,10 +251,10 @@ Partial Public Class haupt
         If BuVerbinden.Text <> "verbinden" Then
 
             Sendepuffer(0) = 250
-            Sendepuffer(1) = CByte(Hauswähler.Value)
+            Sendepuffer(1) = Hauswähler.Value
             Sendepuffer(2) = 99
-            Sendepuffer(3) = CByte(lampe)
-            Sendepuffer(4) = CByte(TrackBarR.Value)
+            Sendepuffer(3) = lampe
+            Sendepuffer(4) = TrackBarR.Value
 
             sendeSendepuffer(5)
 
@@ -270,10 +265,10 @@ Partial Public Class haupt
         If BuVerbinden.Text <> "verbinden" Then
 
             Sendepuffer(0) = 250
-            Sendepuffer(1) = CByte(Hauswähler.Value)
+            Sendepuffer(1) = Hauswähler.Value
             Sendepuffer(2) = 98
-            Sendepuffer(3) = CByte(lampe)
-            Sendepuffer(4) = CByte(TrackBarG.Value)
+            Sendepuffer(3) = lampe
+            Sendepuffer(4) = TrackBarG.Value
 
             sendeSendepuffer(5)
 
@@ -285,10 +280,10 @@ Partial Public Class haupt
         If BuVerbinden.Text <> "verbinden" Then
 
             Sendepuffer(0) = 250
-            Sendepuffer(1) = CByte(Hauswähler.Value)
+            Sendepuffer(1) = Hauswähler.Value
             Sendepuffer(2) = 97
-            Sendepuffer(3) = CByte(lampe)
-            Sendepuffer(4) = CByte(TrackBarB.Value)
+            Sendepuffer(3) = lampe
+            Sendepuffer(4) = TrackBarB.Value
 
             sendeSendepuffer(5)
 
