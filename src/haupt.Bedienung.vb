@@ -63,21 +63,21 @@ Partial Public Class haupt
 
         Lampenwähler.Maximum = lampen
 
-        LampenanzahlUpDown.Maximum = 20
+        LampenanzahlUpDown.Maximum = lampen
 
         Dim x As Integer = 200
         Dim y As Integer = 600
 
-        For haus = 1 To 8
+        For haus = 1 To häuser
             h(haus).name = "Haus " & haus
-            h(haus).lampen = 20
+            h(haus).lampen = lampen
             h(haus).zeitfaktor = 3
             h(haus).helligkeit = 80
 
             x = 100
             y = 500
 
-            For lampe = 1 To 20
+            For lampe = 1 To lampen
                 a(haus, lampe).name = "Zimmer " & lampe
                 ' Defaults stay positive for all 8 houses and 20 lamps, e.g. house 8, lamp 20: R =
                 ' 90 - 40 - 16 = 34, B = 62 - 40 - 16 = 6.
@@ -363,7 +363,7 @@ Partial Public Class haupt
         Next
 
         ' Boxes past the house's lamp count up to 20 are hidden.
-        For i = h(haus).lampen + 1 To 20
+        For i = h(haus).lampen + 1 To lampen
             Dim Gbs() As Control = Controls.Find("GbLa" & i, True)
             If Gbs.Length > 0 Then
                 Gbs(0).Visible = False
