@@ -36,12 +36,11 @@ Partial Public Class haupt
 
     Private Sub haupt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        '打开串口前必须加入的一条语句，用于解决C#多线程时访问控件时的一个错误
+        ' Lets other threads, such as the serial port's, change the controls without an exception.
         CheckForIllegalCrossThreadCalls = False
-        'ликвидация проблемы ошибки в C# в многопоточной среде
 
         Try
-            'Serielle Ports заполнять поля
+            'Serielle Ports in die Liste eintragen
             For Each sp As String In SerialPort.GetPortNames()
                 CbPort.Items.Add(sp)
             Next
