@@ -24,8 +24,8 @@ Partial Class haupt
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EinstellungenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ÜberToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ÜberToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
@@ -305,7 +305,7 @@ Partial Class haupt
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EinstellungenToolStripMenuItem, Me.ÜberToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EinstellungenToolStripMenuItem, Me.HilfeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(984, 24)
@@ -350,18 +350,18 @@ Partial Class haupt
         Me.EinstellungenToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
         Me.EinstellungenToolStripMenuItem.Text = "Einstellungen"
         '
+        'HilfeToolStripMenuItem
+        '
+        Me.HilfeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÜberToolStripMenuItem})
+        Me.HilfeToolStripMenuItem.Name = "HilfeToolStripMenuItem"
+        Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HilfeToolStripMenuItem.Text = "Hilfe"
+        '
         'ÜberToolStripMenuItem
         '
-        Me.ÜberToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÜberToolStripMenuItem1})
         Me.ÜberToolStripMenuItem.Name = "ÜberToolStripMenuItem"
-        Me.ÜberToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.ÜberToolStripMenuItem.Text = "Hilfe"
-        '
-        'ÜberToolStripMenuItem1
-        '
-        Me.ÜberToolStripMenuItem1.Name = "ÜberToolStripMenuItem1"
-        Me.ÜberToolStripMenuItem1.Size = New System.Drawing.Size(99, 22)
-        Me.ÜberToolStripMenuItem1.Text = "Über"
+        Me.ÜberToolStripMenuItem.Size = New System.Drawing.Size(99, 22)
+        Me.ÜberToolStripMenuItem.Text = "Über"
         '
         'OpenFileDialog1
         '

@@ -291,7 +291,7 @@ Partial Public Class haupt
         End If
     End Sub
 
-    Private Sub ÜberToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ÜberToolStripMenuItem1.Click
+    Private Sub ÜberToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÜberToolStripMenuItem.Click
 
         FormÜber.Show()
     End Sub

@@ -37,7 +37,7 @@ Public Class DialogTests
         Shell("chmod +x " & browser, AppWinStyle.Hide, True)
         Environment.SetEnvironmentVariable("BROWSER", browser)
 
-        f.ÜberToolStripMenuItem1.PerformClick()
+        f.ÜberToolStripMenuItem.PerformClick()
         Dim über = Global.Lichterpracht.My.MyProject.Forms.FormÜber
         Assert.That(über.Visible, [Is].True)
         Assert.That(über.Label1.Text, Does.StartWith("Lichterpracht (LiPra) 0.0.2"))
