@@ -26,7 +26,7 @@ Partial Class FormEinstellungen
         Me.Label1 = New System.Windows.Forms.Label()
         Me.UpDownHausnummerNeu = New System.Windows.Forms.NumericUpDown()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BuProgrammieren = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         CType(Me.UpDownHausnummerNeu, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -60,15 +60,15 @@ Partial Class FormEinstellungen
         Me.Label2.TabIndex = 2
         Me.Label2.Text = "Gewünschte Hausnummer"
         '
-        'Button1
+        'BuProgrammieren
         '
-        Me.Button1.BackColor = System.Drawing.Color.Lime
-        Me.Button1.Location = New System.Drawing.Point(43, 185)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(136, 23)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "jetzt programmieren"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.BuProgrammieren.BackColor = System.Drawing.Color.Lime
+        Me.BuProgrammieren.Location = New System.Drawing.Point(43, 185)
+        Me.BuProgrammieren.Name = "BuProgrammieren"
+        Me.BuProgrammieren.Size = New System.Drawing.Size(136, 23)
+        Me.BuProgrammieren.TabIndex = 3
+        Me.BuProgrammieren.Text = "jetzt programmieren"
+        Me.BuProgrammieren.UseVisualStyleBackColor = False
         '
         'Label3
         '
@@ -87,7 +87,7 @@ Partial Class FormEinstellungen
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 311)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BuProgrammieren)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.UpDownHausnummerNeu)
         Me.Controls.Add(Me.Label1)
@@ -106,6 +106,6 @@ Partial Class FormEinstellungen
     Friend WithEvents Label1 As Label
     Friend WithEvents UpDownHausnummerNeu As NumericUpDown
     Friend WithEvents Label2 As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents BuProgrammieren As Button
     Friend WithEvents Label3 As Label
 End Class

@@ -1,6 +1,6 @@
 Public Class FormEinstellungen
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BuProgrammieren_Click(sender As Object, e As EventArgs) Handles BuProgrammieren.Click
         haupt.Sendepuffer(0) = 250
         haupt.Sendepuffer(1) = 190
         ' The designer limits Value to 1 to 20; the Decimal is converted implicitly.

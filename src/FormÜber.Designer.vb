@@ -23,7 +23,7 @@ Partial Class FormÜber
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.labelLink = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'Label1
@@ -36,23 +36,23 @@ Partial Class FormÜber
         Me.Label1.Text = "Lichterpracht (LiPra) 0.0.2" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "2018-02-10" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "c by Max Muster" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Musterstadt, Germany" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Label2
+        'labelLink
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Label2.Location = New System.Drawing.Point(18, 81)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(114, 13)
-        Me.Label2.TabIndex = 1
-        Me.Label2.Text = "http://autor.example"
-        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.labelLink.AutoSize = True
+        Me.labelLink.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.labelLink.Location = New System.Drawing.Point(18, 81)
+        Me.labelLink.Name = "labelLink"
+        Me.labelLink.Size = New System.Drawing.Size(114, 13)
+        Me.labelLink.TabIndex = 1
+        Me.labelLink.Text = "http://autor.example"
+        Me.labelLink.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'FormÜber
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(156, 108)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.labelLink)
         Me.Controls.Add(Me.Label1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -64,5 +64,5 @@ Partial Class FormÜber
     End Sub
 
     Friend WithEvents Label1 As Label
-    Friend WithEvents Label2 As Label
+    Friend WithEvents labelLink As Label
 End Class

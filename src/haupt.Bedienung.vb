@@ -251,7 +251,7 @@ Partial Public Class haupt
         SaveFileDialog1.Title = "Speichern der Lichterpracht Daten"
         SaveFileDialog1.Filter = "Lichterpracht Datei (*.lipra)|*.lipra"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName > "" Then
-            Label4.Text = SaveFileDialog1.FileName
+            labelDatei.Text = SaveFileDialog1.FileName
             lipraSave()
         End If
     End Sub

@@ -27,7 +27,7 @@ Partial Class haupt
         Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ÜberToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.labelDatei = New System.Windows.Forms.Label()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.TbProjektname = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -144,7 +144,7 @@ Partial Class haupt
         Me.RaFunktionslicht = New System.Windows.Forms.RadioButton()
         Me.RaDauerlicht = New System.Windows.Forms.RadioButton()
         Me.GbÜbertragen = New System.Windows.Forms.GroupBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BuEeprom = New System.Windows.Forms.Button()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
@@ -367,14 +367,14 @@ Partial Class haupt
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'Label4
+        'labelDatei
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(21, 17)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(103, 13)
-        Me.Label4.TabIndex = 10
-        Me.Label4.Text = "Keine Datei geladen"
+        Me.labelDatei.AutoSize = True
+        Me.labelDatei.Location = New System.Drawing.Point(21, 17)
+        Me.labelDatei.Name = "labelDatei"
+        Me.labelDatei.Size = New System.Drawing.Size(103, 13)
+        Me.labelDatei.TabIndex = 10
+        Me.labelDatei.Text = "Keine Datei geladen"
         '
         'TbProjektname
         '
@@ -1706,7 +1706,7 @@ Partial Class haupt
         'GbÜbertragen
         '
         Me.GbÜbertragen.BackColor = System.Drawing.Color.Azure
-        Me.GbÜbertragen.Controls.Add(Me.Button1)
+        Me.GbÜbertragen.Controls.Add(Me.BuEeprom)
         Me.GbÜbertragen.Controls.Add(Me.GroupBox7)
         Me.GbÜbertragen.Controls.Add(Me.GroupBox5)
         Me.GbÜbertragen.Controls.Add(Me.BuÜbertragen)
@@ -1718,17 +1718,17 @@ Partial Class haupt
         Me.GbÜbertragen.TabStop = False
         Me.GbÜbertragen.Text = "Einstellungen in das Modell übertragen"
         '
-        'Button1
+        'BuEeprom
         '
-        Me.Button1.BackColor = System.Drawing.Color.Red
-        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button1.ForeColor = System.Drawing.Color.Yellow
-        Me.Button1.Location = New System.Drawing.Point(4, 70)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(129, 31)
-        Me.Button1.TabIndex = 68
-        Me.Button1.Text = "Hausdaten in EEPROM"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.BuEeprom.BackColor = System.Drawing.Color.Red
+        Me.BuEeprom.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BuEeprom.ForeColor = System.Drawing.Color.Yellow
+        Me.BuEeprom.Location = New System.Drawing.Point(4, 70)
+        Me.BuEeprom.Name = "BuEeprom"
+        Me.BuEeprom.Size = New System.Drawing.Size(129, 31)
+        Me.BuEeprom.TabIndex = 68
+        Me.BuEeprom.Text = "Hausdaten in EEPROM"
+        Me.BuEeprom.UseVisualStyleBackColor = False
         '
         'GroupBox7
         '
@@ -1767,7 +1767,7 @@ Partial Class haupt
         Me.gbKontrollelemente.Controls.Add(Me.GbÜbertragen)
         Me.gbKontrollelemente.Controls.Add(Me.GroupBox1)
         Me.gbKontrollelemente.Controls.Add(Me.GroupBox3)
-        Me.gbKontrollelemente.Controls.Add(Me.Label4)
+        Me.gbKontrollelemente.Controls.Add(Me.labelDatei)
         Me.gbKontrollelemente.Dock = System.Windows.Forms.DockStyle.Right
         Me.gbKontrollelemente.Location = New System.Drawing.Point(703, 24)
         Me.gbKontrollelemente.Name = "gbKontrollelemente"

@@ -33,7 +33,7 @@ Partial Class haupt
     Friend WithEvents TbHell As TrackBar
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents NumericUpDown1 As NumericUpDown
-    Friend WithEvents Button1 As Button
+    Friend WithEvents BuEeprom As Button
     Friend WithEvents labelGruppeIst As Label
     Friend WithEvents hellist As Label
     Friend WithEvents zeitist As Label

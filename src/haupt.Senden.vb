@@ -83,7 +83,7 @@ Partial Public Class haupt
         rtbSerialin.ScrollToCaret()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BuEeprom_Click(sender As Object, e As EventArgs) Handles BuEeprom.Click
         Sendepuffer(0) = 250
         Sendepuffer(1) = Hauswähler.Value
         Sendepuffer(2) = 30

@@ -18,7 +18,7 @@ Partial Class haupt
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents labelDatei As System.Windows.Forms.Label
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents TbProjektname As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label

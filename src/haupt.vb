@@ -81,7 +81,7 @@ Partial Public Class haupt
             h = hNeu
             a = aNeu
             TbProjektname.Text = projektname
-            Label4.Text = OpenFileDialog1.FileName
+            labelDatei.Text = OpenFileDialog1.FileName
             NeuanzeigeAktuellesHaus()
         Catch ex As Exception
             MsgBox(ex.Message)

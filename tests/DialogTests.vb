@@ -15,7 +15,7 @@ Public Class DialogTests
         Verbinden()
         Dim dialog = Einstellungen()
         Dim ab = Modellhaus.Marke()
-        dialog.Button1.PerformClick()
+        dialog.BuProgrammieren.PerformClick()
         Assert.That(Modellhaus.Empfangen(ab, "250 190 5 5 5 "), [Is].EqualTo("250 190 5 5 5 "))
     End Sub
 
@@ -23,7 +23,7 @@ Public Class DialogTests
     Public Sub Senden_ohne_Verbindung_meldet_und_sendet_nichts()
         Dim dialog = Einstellungen()
         Dim ab = Modellhaus.Marke()
-        Assert.That(MitMeldung(AddressOf dialog.Button1.PerformClick), [Is].True)
+        Assert.That(MitMeldung(AddressOf dialog.BuProgrammieren.PerformClick), [Is].True)
         Assert.That(Modellhaus.Empfangen(ab), [Is].Empty)
         Assert.That(f.BuVerbinden.Text, [Is].EqualTo("verbinden"))
     End Sub
@@ -41,7 +41,7 @@ Public Class DialogTests
         Dim über = Global.Lichterpracht.My.MyProject.Forms.FormÜber
         Assert.That(über.Visible, [Is].True)
         Assert.That(über.Label1.Text, Does.StartWith("Lichterpracht (LiPra) 0.0.2"))
-        Auslösen(über.Label2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Auslösen(über.labelLink, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         For i = 1 To 50
             If File.Exists(ziel) AndAlso File.ReadAllText(ziel) <> "" Then Exit For
             Threading.Thread.Sleep(100)

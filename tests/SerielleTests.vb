@@ -138,6 +138,6 @@ Public Class SerielleTests
     <Test>
     Public Sub Hausdaten_in_EEPROM()
         Verbinden()
-        Assert.That(Gesendet(AddressOf f.Button1.PerformClick, "250 1 30 "), [Is].EqualTo("250 1 30 "))
+        Assert.That(Gesendet(AddressOf f.BuEeprom.PerformClick, "250 1 30 "), [Is].EqualTo("250 1 30 "))
     End Sub
 End Class

@@ -42,7 +42,7 @@ Public Class StartUndDateiTests
         f.lipraRead()
 
         Assert.That(f.TbProjektname.Text, [Is].EqualTo("Dorf"))
-        Assert.That(f.Label4.Text, [Is].EqualTo(datei))
+        Assert.That(f.labelDatei.Text, [Is].EqualTo(datei))
         Assert.That(f.Hausname.Text, [Is].EqualTo("Werkstatt"))
         Assert.That(f.UpR.Value, [Is].EqualTo(40))
         Assert.That(f.GbLa1.Text, [Is].EqualTo("1 Zimmer 1"))
@@ -60,7 +60,7 @@ Public Class StartUndDateiTests
         Assert.That(MitMeldung(AddressOf f.lipraRead), [Is].True)
         Assert.That(f.Hausname.Text, [Is].EqualTo("Haus 1"))
         Assert.That(f.TbProjektname.Text, [Is].EqualTo(""))
-        Assert.That(f.Label4.Text, [Is].EqualTo("Keine Datei geladen"))
+        Assert.That(f.labelDatei.Text, [Is].EqualTo("Keine Datei geladen"))
 
         ' A cancelled dialog reads no file, not even the one loaded before.
         f.SaveFileDialog1.FileName = datei
