@@ -1,8 +1,6 @@
 Partial Public Class haupt
     Inherits System.Windows.Forms.Form
 
-    'Erforderlich für die Steuerelementvorlage.
-
     Private Sub RadioRotAus_CheckedChanged(sender As Object, e As EventArgs) Handles RadioRotAus.CheckedChanged
         If RadioRotAus.Checked = True Then
             ' Only the first four bytes are sent.
@@ -392,7 +390,7 @@ Partial Public Class haupt
         Return start
     End Function
 
-    'Eine Konfiguration der Member "Overrides" ist für die Steuerelementvorlage erforderlich.
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
